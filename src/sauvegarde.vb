@@ -1,0 +1,89 @@
+Imports System.IO
+''' <summary>
+''' Form that copies the program's database, settings files and data folders into a folder the user
+''' picks.
+''' </summary>
+Public Class sauvegarde
+    Dim sFichier As String
+    Dim tabFormat As New ArrayList
+
+    Public Sub New()
+        MyBase.New()
+
+        'Cet appel est requis par le Concepteur Windows Form.
+        InitializeComponent()
+
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Try
+            If Me.FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                ' A cancelled dialog leaves sFichier and TextBox1 unchanged.
+                sFichier = FolderBrowserDialog1.SelectedPath
+            Else : Exit Sub
+            End If
+            Dim rep As DirectoryInfo = New DirectoryInfo(sFichier)
+            TextBox1.Text = rep.FullName
+        Catch
+        End Try
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Close()
+
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Try
+            Dim nom As String
+            nom = Me.TextBox1.Text & "\"
+            ' Nothing is copied and the form stays open unless the typed or chosen folder exists.
+            If Directory.Exists(nom) = True Then
+                ' Each copy runs on its own, so a missing source file does not stop the rest.
+                copier("C:\Program Files\Obvira Software\Ptit Blio\biblio01.mdb", nom & "biblio01.mdb")
+                copier("C:\Program Files\Obvira Software\Ptit Blio\biblio01_sav.mdb", nom & "biblio01_sav.mdb")
+                copier("C:\Program Files\Obvira Software\Ptit Blio\datap.bib", nom & "datap.bib")
+                copier("C:\Program Files\Obvira Software\Ptit Blio\format.bib", nom & "format.bib")
+                copier("C:\Program Files\Obvira Software\Ptit Blio\listeMots.bib", nom & "listeMots.bib")
+                copier("C:\Program Files\Obvira Software\Ptit Blio\sup.bib", nom & "sup.bib")
+                copier("C:\Program Files\Obvira Software\Ptit Blio\supclasses.bib", nom & "supclasses.bib")
+                copier("C:\Program Files\Obvira Software\Ptit Blio\suputil.bib", nom & "suputil.bib")
+                copierDossier("C:\Program Files\Obvira Software\Ptit Blio\classes", nom & "classes")
+                copierDossier("C:\Program Files\Obvira Software\Ptit Blio\couvertures", nom & "couvertures")
+                copierDossier("C:\Program Files\Obvira Software\Ptit Blio\livres", nom & "livres")
+                copierDossier("C:\Program Files\Obvira Software\Ptit Blio\utilisateurs", nom & "utilisateurs")
+                ' copier and copierDossier report no failure, so this message appears whenever the
+                ' folder exists.
+                MessageBox.Show("Sauvegarde effectuée", "Attention", MessageBoxButtons.OK)
+                Me.TextBox1.Text = Nothing
+                Me.Close()
+            End If
+        Catch
+        End Try
+    End Sub
+
+    Private Function copier(ByVal nom1 As String, ByVal nom2 As String)
+        Try
+            ' File.Copy without the overwrite flag throws when the target exists, so the old copy
+            ' is deleted first.
+            If IO.File.Exists(nom2) = True Then
+                IO.File.Delete(nom2)
+            Else
+            End If
+            IO.File.Copy(nom1, nom2)
+        Catch
+        End Try
+    End Function
+
+    Private Function copierDossier(ByVal nom1 As String, ByVal nom2 As String)
+        Try
+            Dim fso
+            fso = CreateObject("Scripting.FileSystemObject")
+            ' The True argument makes CopyFolder overwrite files already in the target folder.
+            fso.CopyFolder(nom1, nom2, True)
+        Catch
+        End Try
+    End Function
+
+
+End Class
