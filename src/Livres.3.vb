@@ -6,16 +6,19 @@ Partial Public Class Livres
     Inherits System.Windows.Forms.Form
 
     Dim sFichier As String
-    Dim accestexte As textes
+    Dim accestexte As New textes
     Dim index As Integer
     Dim exnom As String
 
-    Dim list As listes
+    Dim list As New listes
 
-    Dim Accesbase As BaseDB
+    Dim Accesbase As New BaseDB
     Dim dataLivre As DataSet
     Dim dataUtil As DataSet
     Dim adapterlivre As OleDbDataAdapter
+    Dim adapterUtil As OleDbDataAdapter
+    Dim tabFormat As New ArrayList
+    Dim imageRef As String
 
     ''' <summary>
     ''' One borrowed-book entry, used both for the due list and for the top-three borrow counts.
@@ -35,7 +38,7 @@ Partial Public Class Livres
     Dim iNbfois2 As Integer
     Dim iNbfois3 As Integer
 
-    Dim imprimer As impression
+    Dim imprimer As New impression
 
 #Region " Code généré par le Concepteur Windows Form "
 

@@ -1,0 +1,3 @@
+CREATE TABLE Livres ([01 Numero] INT, [02 Titre] VARCHAR(50), [03 Auteur] VARCHAR(50), [04 Mot clef 1] VARCHAR(50), [05 Mot clef 2] VARCHAR(50), [06 Mot clef 3] VARCHAR(50), [07 DateEntree] DATETIME, [08 NombreFois] INT, [09 DernierUtil] VARCHAR(50), [10 Image] VARCHAR(50), [11 Present] BIT, [12 couleur] VARCHAR(50), [13 Genre] VARCHAR(50), [pris le] DATETIME, [rendu le] DATETIME);
+CREATE TABLE Utilisateurs ([01 IDUtilisateur] INT, [02 Nom] VARCHAR(50), [03 Prenom] VARCHAR(50), [04 Classe] VARCHAR(50), [05 NbrEmprun] INT, [06 Image] VARCHAR(50), [07 livre] VARCHAR(50), [08 autorisation] INT, [09] VARCHAR(50), [10] VARCHAR(50));
+CREATE TABLE Classes ([Image] VARCHAR(50), Nom VARCHAR(50));

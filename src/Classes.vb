@@ -1,0 +1,3 @@
+Public Class Classes
+    Inherits System.Windows.Forms.Form
+End Class

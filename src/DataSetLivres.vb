@@ -1,0 +1,3 @@
+Public Class DataSetLivres
+    Inherits DataSet
+End Class

@@ -1,0 +1,3 @@
+Public Class DataSetUtilisateur
+    Inherits DataSet
+End Class

@@ -1,0 +1,3 @@
+Public Class DatasetClasses
+    Inherits DataSet
+End Class

@@ -1,0 +1,3 @@
+Public Class Utilisateurs
+    Inherits System.Windows.Forms.Form
+End Class

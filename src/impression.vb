@@ -1,0 +1,3 @@
+Public Class impression
+    Inherits System.Windows.Forms.Form
+End Class

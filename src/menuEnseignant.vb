@@ -1,0 +1,3 @@
+Public Class menuEnseignant
+    Inherits System.Windows.Forms.Form
+End Class
