@@ -86,8 +86,8 @@ Partial Class BaseDB
         '
         'connectionBiblio01
         '
-        Me.connectionBiblio01.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Password="""";User ID=Admin;Data Source=C:\Prog" & _
-            "ram Files\Obvira Software\Ptit Blio\biblio01.mdb;Mode=Share Deny None;Extended P" & _
+        Me.connectionBiblio01.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Password="""";User ID=Admin;Data Source=" & _
+            "biblio01.mdb;Mode=Share Deny None;Extended P" & _
             "roperties="""";Jet OLEDB:System database="""";Jet OLEDB:Registry Path="""";Jet OLEDB" & _
             ":Database Password="""";Jet OLEDB:Engine Type=5;Jet OLEDB:Database Locking Mode=" & _
             "1;Jet OLEDB:Global Partial Bulk Ops=2;Jet OLEDB:Global Bulk Transactions=1;Jet O" & _

@@ -52,7 +52,7 @@ Public Class BaseDB
             ' returned.
             For Each row In DataSetLivres1.Tables("Livres").Rows
                 If row(0) = Num Then
-                    If row(10) = "Oui" Then
+                    If row(10) = True Then
                         LivresEnStock = True
                     Else : LivresEnStock = False
                     End If
@@ -73,7 +73,7 @@ Public Class BaseDB
             Dim row As DataRow
             For Each row In DataSetLivres1.Tables("Livres").Rows
                 If row(0) = Num Then
-                    If row(10) = "Non" Then
+                    If row(10) = False Then
                         LivresAbsent = True
                     Else : LivresAbsent = False
                     End If
@@ -311,7 +311,7 @@ Public Class BaseDB
                 If row(0).ToString = numero Then
                     ' Image.FromFile keeps the cover file open while the image is shown, so
                     ' supimages cannot delete that file during that time.
-                    boiteimage.Image = Image.FromFile("couvertures\" & row(9))
+                    boiteimage.Image = Image.FromFile(Path.Combine("couvertures", row(9)))
                     boite1.Text = row(1)
                     boite2.Text = row(2)
                     ' Removes 8 characters from index 11, which fits a 19-character "dd/MM/yyyy
@@ -530,8 +530,8 @@ Public Class BaseDB
             FileOpen(numfich, "sup.bib", OpenMode.Input)
             While EOF(numfich) = False
                 chaine = LineInput(numfich)
-                If File.Exists("couvertures\" & chaine) = True Then
-                    Dim fich As New FileInfo("couvertures\" & chaine)
+                If File.Exists(Path.Combine("couvertures", chaine)) = True Then
+                    Dim fich As New FileInfo(Path.Combine("couvertures", chaine))
                     ' Kill fails on a read-only file, so the attributes are reset first.
                     fich.Attributes = FileAttributes.Normal
                     Kill("couvertures\" & chaine)
@@ -545,8 +545,8 @@ Public Class BaseDB
             FileOpen(numfich, "suputil.bib", OpenMode.Input)
             While EOF(numfich) = False
                 chaine = LineInput(numfich)
-                If File.Exists("utilisateurs\" & chaine) = True Then
-                    Dim fich As New FileInfo("utilisateurs\" & chaine)
+                If File.Exists(Path.Combine("utilisateurs", chaine)) = True Then
+                    Dim fich As New FileInfo(Path.Combine("utilisateurs", chaine))
                     fich.Attributes = FileAttributes.Normal
                     Kill("utilisateurs\" & chaine)
                 End If
@@ -554,13 +554,11 @@ Public Class BaseDB
             FileClose(numfich)
             Kill("suputil.bib")
             texte.creer("suputil.bib")
-            ' Windows paths ignore case, so this is the same file that SupClasse writes as
-            ' "supClasses.bib".
             FileOpen(numfich, "supclasses.bib", OpenMode.Input)
             While EOF(numfich) = False
                 chaine = LineInput(numfich)
-                If File.Exists("classes\" & chaine) = True Then
-                    Dim fich As New FileInfo("classes\" & chaine)
+                If File.Exists(Path.Combine("classes", chaine)) = True Then
+                    Dim fich As New FileInfo(Path.Combine("classes", chaine))
                     fich.Attributes = FileAttributes.Normal
                     Kill("classes\" & chaine)
                 End If
@@ -648,8 +646,8 @@ Public Class BaseDB
         Try
             Dim row As DataRow
             For Each row In DataSetUtilisateur1.Tables("Utilisateurs").Rows
-                If row(0) <> num Then
-                    Return False
+                If row(0) = num Then
+                    Return True
                 End If
             Next
         Catch
@@ -680,7 +678,7 @@ Public Class BaseDB
             For Each row In Me.DatasetClasses1.Tables("classes").Rows
                 If row(1) = nom Then
                     ' Queued in the class image list for supimages.
-                    texte.ecrire("supClasses.bib", row(0))
+                    texte.ecrire("supclasses.bib", row(0))
                     row.Delete()
                     ClassesAdapter.Update(Me.DatasetClasses1, "classes")
                     Exit Sub

@@ -3,6 +3,11 @@ Imports System.IO
 Partial Public Class Livres
     Inherits System.Windows.Forms.Form
 
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
     Private Sub TabPage1_load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Holds the name of the step reached. On any exception only that label is shown, so
         ' the message tells which group of steps failed.
@@ -123,8 +128,8 @@ Partial Public Class Livres
             ' becomes one item, duplicates included.
             liste.Items.Clear()
             num1 = FreeFile()
-            If File.Exists("C:\Program Files\Obvira Software\Ptit Blio\listeMots.bib") Then
-                FileOpen(num1, "C:\Program Files\Obvira Software\Ptit Blio\listeMots.bib", OpenMode.Input)
+            If File.Exists("listeMots.bib") Then
+                FileOpen(num1, "listeMots.bib", OpenMode.Input)
                 Do Until EOF(num1)
                     liste.Items.Add(LineInput(num1))
                 Loop
@@ -168,7 +173,6 @@ Partial Public Class Livres
             ' Nothing here means 0. If the control's Minimum is above 0 this throws, and the
             ' fields after it are not reset.
             NumericUpDown5.Value = Nothing
-            Label48.Text = Not Label49.Text = Label50.Text
             iNbfois1 = iNbfois2 = iNbfois2 = 0
             LivresEmpruntes1 = New livres.UtilLivre()
             LivresEmpruntes2 = New livres.UtilLivre()
@@ -194,14 +198,14 @@ Partial Public Class Livres
             Dim tablo() As String
             Dim nouveauFich As String
             tablo = Directory.GetDirectories("couvertures")
-            nouveauFich = "couvertures\" + index.ToString + boite1.Text
+            nouveauFich = Path.Combine("couvertures", index.ToString + boite1.Text)
             Dim fichier As New FileInfo(sFichier)
             ' When boite1 holds a.jpg and index is 0, the copy goes to couvertures\0a.jpg.
             ' While that name is taken it tries 1a.jpg, then 2a.jpg, and so on, with one more
             ' recursive call for each retry.
             If Not File.Exists(nouveauFich) Then
                 fichier.CopyTo("couvertures\" + index.ToString + fichier.Name)
-                accestexte.creer("Livres\" + index.ToString + fichier.Name + ".txt")
+                accestexte.creer("livres\" + index.ToString + fichier.Name + ".txt")
                 boite2.Text = index.ToString + fichier.Name
             Else : copierImagetext(sFichier, index + 1, boite1, boite2)
 
@@ -360,7 +364,7 @@ Partial Public Class Livres
                     Next
                     TextBox25.Text = row(9)
                     ' The cover file stays open while it is shown in PictureBox3.
-                    PictureBox3.Image = Image.FromFile("couvertures\" & row(9))
+                    PictureBox3.Image = Image.FromFile(Path.Combine("couvertures", row(9)))
                     If row(10) = True Then
                         TextBox26.Text = "présent"
                     Else : TextBox26.Text = "absent"
@@ -370,15 +374,15 @@ Partial Public Class Livres
                     ' DBNull.ToString() gives an empty string, which compares equal to
                     ' Nothing.
                     If row(13).ToString() <> Nothing Then
-                        ' Keeps only the first 9 characters. A value shorter than that throws
-                        ' and ends the load. A DBNull becomes an empty string and takes the
+                        ' Keeps only the date, its first 10 characters. A value shorter than that
+                        ' throws and ends the load. A DBNull becomes an empty string and takes the
                         ' Else branch instead.
-                        TextBox29.Text = row(13).ToString.Substring(0, 9)
+                        TextBox29.Text = row(13).ToString.Substring(0, 10)
                     Else
                         TextBox29.Text = Nothing
                     End If
                     If row(14).ToString() <> Nothing Then
-                        TextBox30.Text = row(14).ToString.Substring(0, 9)
+                        TextBox30.Text = row(14).ToString.Substring(0, 10)
                     Else
                         TextBox30.Text = Nothing
                     End If
@@ -494,7 +498,7 @@ Partial Public Class Livres
                     ' Keeps the cover name from before the edit. remplaceImage uses it to find
                     ' the old text file under livres.
                     exnom = row(9)
-                    PictureBox4.Image = Image.FromFile("couvertures\" & row(9))
+                    PictureBox4.Image = Image.FromFile(Path.Combine("couvertures", row(9)))
                     nbChargement += 1
 
 
@@ -577,15 +581,15 @@ Partial Public Class Livres
             Dim tablo() As String
             Dim nouveauFich As String
             tablo = Directory.GetDirectories("couvertures")
-            nouveauFich = "couvertures\" + index.ToString + boite1.Text
+            nouveauFich = Path.Combine("couvertures", index.ToString + boite1.Text)
             Dim fichier As New FileInfo(sFichier)
             If Not File.Exists(nouveauFich) Then
                 fichier.CopyTo("couvertures\" + index.ToString + fichier.Name)
                 ' This must run before the next line, because it reads boite1.Text while that
                 ' still holds the picked file name. If it throws, the cover copy already made
                 ' stays on disk and boite1 keeps its old text.
-                Rename("livres\" + exnom + ".txt", "livres\" + boite1.Text + ".txt")
-                boite1.Text = fichier.Name
+                Rename("livres\" + exnom + ".txt", "livres\" + index.ToString + boite1.Text + ".txt")
+                boite1.Text = index.ToString + fichier.Name
                 index = index + 1
             Else : remplaceImage(sFichier, index + 1, boite1, exnom)
             End If

@@ -125,10 +125,10 @@ Partial Public Class Livres
             ListBox1.Items.Clear()
             For Each Mesrows In dataLivre.Tables("Livres").Rows
                 ' Column 0 is the book number. Column 9 is the base name shared by the cover in
-                ' couvertures\ and the keyword file Livres\<name>.txt.
+                ' couvertures\ and the keyword file livres\<name>.txt.
                 If Mesrows(0) = num Then
-                    PictureBox5.Image = Image.FromFile("couvertures\" & Mesrows(9))
-                    list.chargementListe("Livres\" & Mesrows(9) & ".txt", ListBox1)
+                    PictureBox5.Image = Image.FromFile(Path.Combine("couvertures", Mesrows(9)))
+                    list.chargementListe("livres\" & Mesrows(9) & ".txt", ListBox1)
                 End If
             Next
         Catch
@@ -277,20 +277,23 @@ Partial Public Class Livres
                 If Mesrows2(7) > iNbfois1 Then
                     LivresEmpruntes3 = LivresEmpruntes2
                     LivresEmpruntes2 = LivresEmpruntes1
-                    LivresEmpruntes1.nom = Mesrows3(1)
+                    iNbfois3 = iNbfois2
+                    iNbfois2 = iNbfois1
+                    LivresEmpruntes1.nom = Mesrows2(8)
                     LivresEmpruntes1.titre = Mesrows2(1)
                     LivresEmpruntes1.num = Mesrows2(0)
                     LivresEmpruntes1.iNbfois = Mesrows2(7)
                     iNbfois1 = LivresEmpruntes1.iNbfois
                 ElseIf (iNbfois1 >= Mesrows2(7)) And (Mesrows2(7) > iNbfois2) Then
                     LivresEmpruntes3 = LivresEmpruntes2
-                    LivresEmpruntes2.nom = Mesrows3(1)
+                    iNbfois3 = iNbfois2
+                    LivresEmpruntes2.nom = Mesrows2(8)
                     LivresEmpruntes2.titre = Mesrows2(1)
                     LivresEmpruntes2.num = Mesrows2(0)
                     LivresEmpruntes2.iNbfois = Mesrows2(7)
                     iNbfois2 = LivresEmpruntes2.iNbfois
                 ElseIf (iNbfois2 >= Mesrows2(7)) And (Mesrows2(7) > iNbfois3) Then
-                    LivresEmpruntes3.nom = Mesrows3(1)
+                    LivresEmpruntes3.nom = Mesrows2(8)
                     LivresEmpruntes3.titre = Mesrows2(1)
                     LivresEmpruntes3.num = Mesrows2(0)
                     LivresEmpruntes3.iNbfois = Mesrows2(7)
@@ -391,10 +394,10 @@ Partial Public Class Livres
             ' Checked gives a height of 736, and unchecked returns to 456. The tab control and the
             ' form are kept the same size.
             TabControl1.Size = New Size(556, 736)
-            ActiveForm.Size = New Size(556, 736)
+            Me.Size = New Size(556, 736)
         Else
             TabControl1.Size = New Size(556, 456)
-            ActiveForm.Size = New Size(556, 456)
+            Me.Size = New Size(556, 456)
         End If
     End Sub
 

@@ -556,11 +556,12 @@ Partial Public Class identification
             For Each dossier In fichier
 
                 For Each row In dataUtil.Tables("utilisateurs").Rows
-                    ' GetFiles("utilisateurs") returns paths starting with "utilisateurs\", so the
-                    ' prefix is added to column 5 before comparing. Column 3 must hold the class
-                    ' name found above. Pictures follow the folder order, not the table order, and
-                    ' a file listed by two matching rows is added twice.
-                    If (row(3) = nomclasse) And ("utilisateurs\" & row(5) = dossier) Then
+                    ' GetFiles("utilisateurs") returns paths starting with "utilisateurs" and the
+                    ' system's separator ("\" on Windows, "/" under Mono on Linux), so that prefix
+                    ' is added to column 5 before comparing. Column 3 must hold the class name
+                    ' found above. Pictures follow the folder order, not the table order, and a
+                    ' file listed by two matching rows is added twice.
+                    If (row(3) = nomclasse) And ("utilisateurs" & Path.DirectorySeparatorChar & row(5) = dossier) Then
                         photo.Add(dossier)
                         index = index + 1
                     End If

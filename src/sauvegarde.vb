@@ -40,18 +40,18 @@ Public Class sauvegarde
             ' Nothing is copied and the form stays open unless the typed or chosen folder exists.
             If Directory.Exists(nom) = True Then
                 ' Each copy runs on its own, so a missing source file does not stop the rest.
-                copier("C:\Program Files\Obvira Software\Ptit Blio\biblio01.mdb", nom & "biblio01.mdb")
-                copier("C:\Program Files\Obvira Software\Ptit Blio\biblio01_sav.mdb", nom & "biblio01_sav.mdb")
-                copier("C:\Program Files\Obvira Software\Ptit Blio\datap.bib", nom & "datap.bib")
-                copier("C:\Program Files\Obvira Software\Ptit Blio\format.bib", nom & "format.bib")
-                copier("C:\Program Files\Obvira Software\Ptit Blio\listeMots.bib", nom & "listeMots.bib")
-                copier("C:\Program Files\Obvira Software\Ptit Blio\sup.bib", nom & "sup.bib")
-                copier("C:\Program Files\Obvira Software\Ptit Blio\supclasses.bib", nom & "supclasses.bib")
-                copier("C:\Program Files\Obvira Software\Ptit Blio\suputil.bib", nom & "suputil.bib")
-                copierDossier("C:\Program Files\Obvira Software\Ptit Blio\classes", nom & "classes")
-                copierDossier("C:\Program Files\Obvira Software\Ptit Blio\couvertures", nom & "couvertures")
-                copierDossier("C:\Program Files\Obvira Software\Ptit Blio\livres", nom & "livres")
-                copierDossier("C:\Program Files\Obvira Software\Ptit Blio\utilisateurs", nom & "utilisateurs")
+                copier("biblio01.mdb", nom & "biblio01.mdb")
+                copier("biblio01_sav.mdb", nom & "biblio01_sav.mdb")
+                copier("datap.bib", nom & "datap.bib")
+                copier("format.bib", nom & "format.bib")
+                copier("listeMots.bib", nom & "listeMots.bib")
+                copier("sup.bib", nom & "sup.bib")
+                copier("supclasses.bib", nom & "supclasses.bib")
+                copier("suputil.bib", nom & "suputil.bib")
+                copierDossier("classes", nom & "classes")
+                copierDossier("couvertures", nom & "couvertures")
+                copierDossier("livres", nom & "livres")
+                copierDossier("utilisateurs", nom & "utilisateurs")
                 ' copier and copierDossier report no failure, so this message appears whenever the
                 ' folder exists.
                 MessageBox.Show("Sauvegarde effectuée", "Attention", MessageBoxButtons.OK)
