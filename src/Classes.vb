@@ -28,14 +28,13 @@ Public Class Classes
     End Sub
 
     ''' <summary>
-    ''' Lists column 1 (Nom) of the Classes table. A row left deleted by a failed Update is
-    ''' skipped, since its values can no longer be read.
+    ''' Lists column 1 (Nom) of the Classes table.
     ''' </summary>
     Private Sub chargerClasses()
         Try
             ComboBox1.Items.Clear()
             For Each row As DataRow In accesbase.DatasetClasses1.Tables("Classes").Rows
-                If row.RowState <> DataRowState.Deleted Then ComboBox1.Items.Add(row(1))
+                ComboBox1.Items.Add(row(1))
             Next
         Catch
         End Try
@@ -103,7 +102,7 @@ Public Class Classes
                 Exit Sub
             End If
             If MessageBox.Show("êtes-vous certain de supprimer la classe " & ComboBox1.Text & " ?", "attention", MessageBoxButtons.YesNo) = DialogResult.No Then Exit Sub
-            ' The picture is queued in supClasses.bib and deleted at the next start.
+            ' The picture is queued in supclasses.bib and deleted at the next start.
             accesbase.SupClasse(ComboBox1.Text)
             chargerClasses()
             MessageBox.Show("la classe a été supprimée", "attention")

@@ -70,6 +70,9 @@ Public Class LivresTests
             Assert.Equal({"aventure", "bd", "mer"}, File.ReadAllLines("listeMots.bib"))
             Assert.Contains("mer", f.ComboBox7.Items.Cast(Of String)())
             Assert.Equal("", f.TextBox1.Text)
+            ' Une autre couverture du même nom prend l'indice libre suivant.
+            Ajouter(d, f, 8, "Tintin", "couv.png")
+            Assert.Equal("1couv.png", Lire("SELECT [10 Image] FROM Livres WHERE [01 Numero] = 8"))
         End Using
     End Sub
 
