@@ -7,6 +7,8 @@ Partial Public Class Livres
             If Not (components Is Nothing) Then
                 components.Dispose()
             End If
+            ' la fenêtre d'impression, montrée à chaque impression, part avec la fenêtre des livres
+            imprimer.Dispose()
         End If
         MyBase.Dispose(disposing)
     End Sub

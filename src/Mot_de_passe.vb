@@ -32,6 +32,7 @@ Public Class Mot_de_passe
             ' le menu enseignant est ouvert, puis on revient à une identification neuve
             Dim f As New menuEnseignant
             f.ShowDialog()
+            f.Dispose()
             Me.Close()
             ' fermer runs once this dialog's ShowDialog has returned: under Mono, closing the
             ' identification window while this dialog still runs its loop leaves the start waiting.

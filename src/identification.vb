@@ -519,7 +519,7 @@ Partial Public Class identification
         Try
             Dim f As Form = New Mot_de_passe(Me)
             f.ShowDialog()
-
+            f.Dispose()
         Catch
 
         End Try

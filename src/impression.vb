@@ -48,6 +48,9 @@ Public Class impression
     ' Draws the lines that fit on the page; HasMorePages asks for another page for the rest.
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Try
+            ' Mono's printer graphics take the hundredths of an inch (MarginBounds, the font) as
+            ' points, which draws the page 100/72 too large: it is scaled back to its real size.
+            If Type.GetType("Mono.Runtime") IsNot Nothing Then e.Graphics.ScaleTransform(0.72F, 0.72F)
             Dim y As Single = e.MarginBounds.Top
             Dim format As New StringFormat
             ' les tabulations tous les 8 caractères, comme à l'écran

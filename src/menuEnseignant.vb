@@ -17,6 +17,7 @@ Public Class menuEnseignant
         Try
             Dim f As New Livres
             f.ShowDialog()
+            f.Dispose()
         Catch
 
         End Try
@@ -27,6 +28,7 @@ Public Class menuEnseignant
         Try
             Dim f As New Utilisateurs
             f.ShowDialog()
+            f.Dispose()
         Catch
 
         End Try
@@ -37,6 +39,7 @@ Public Class menuEnseignant
         Try
             Dim f As New Classes
             f.ShowDialog()
+            f.Dispose()
         Catch
 
         End Try
@@ -47,6 +50,7 @@ Public Class menuEnseignant
         Try
             Dim f As New sauvegarde
             f.ShowDialog()
+            f.Dispose()
         Catch
 
         End Try
@@ -57,6 +61,7 @@ Public Class menuEnseignant
         Try
             Dim f As New BaseDB
             f.ShowDialog()
+            f.Dispose()
         Catch
 
         End Try

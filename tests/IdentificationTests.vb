@@ -54,6 +54,37 @@ Public Class IdentificationTests
         End Using
     End Sub
 
+    ' Under Mono a modal window left undisposed is finalized later, and that ends the program.
+    <Fact>
+    Public Sub FenetresDuMenuEnseignantLibereesApresFermeture()
+        Using d As New DossierTest()
+            Dim m As New menuEnseignant
+            m.Show()
+            Dim fenetres As New List(Of Form)
+            Dim fermer As Action(Of Form) = Sub(f)
+                                                fenetres.Add(f)
+                                                f.Close()
+                                            End Sub
+            d.Quand(Of impression)(fermer)
+            ' The print is posted: under Mono the helper's timer does not tick again while it runs.
+            d.Quand(Of Livres)(Sub(f) f.BeginInvoke(New MethodInvoker(Sub()
+                                                                          Cliquer(f.Button22)
+                                                                          fermer(f)
+                                                                      End Sub)))
+            Cliquer(m.Button1)
+            d.Quand(Of Utilisateurs)(fermer)
+            Cliquer(m.Button2)
+            d.Quand(Of Classes)(fermer)
+            Cliquer(m.Button3)
+            d.Quand(Of sauvegarde)(fermer)
+            Cliquer(m.Button4)
+            d.Quand(Of BaseDB)(fermer)
+            Cliquer(m.Button5)
+            Assert.Equal(6, fenetres.Count)
+            Assert.All(fenetres, Sub(f) Assert.True(f.IsDisposed))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ClasseEtUtilisateurMontresPuisChoisis()
         Using d As New DossierTest()
