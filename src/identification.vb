@@ -283,7 +283,8 @@ Partial Public Class identification
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         'permet de quitter l'application
         ' Une boite de dialogue de la class MessageBox est affichée  avec 3 paramètres, un message, un titre et un bouton (ok annuler) 
-        If MessageBox.Show("Etes-vous certain de vouloir quitter Ptitblio?", "Attention", MessageBoxButtons.OKCancel) = DialogResult.OK Then End
+        ' This window is disposed before End: Mono finalizes the box as the program ends, and the box still names it as owner.
+        If MessageBox.Show("Etes-vous certain de vouloir quitter Ptitblio?", "Attention", MessageBoxButtons.OKCancel) = DialogResult.OK Then Me.Dispose() : End
 
     End Sub
 

@@ -49,8 +49,9 @@ Public Class impression
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Try
             ' Mono's printer graphics take the hundredths of an inch (MarginBounds, the font) as
-            ' points, which draws the page 100/72 too large: it is scaled back to its real size.
-            If Type.GetType("Mono.Runtime") IsNot Nothing Then e.Graphics.ScaleTransform(0.72F, 0.72F)
+            ' points, which draws the page 100/72 too large: it is scaled back to its real size. The
+            ' same graphics serve every page, so the scale is set, not multiplied.
+            If Type.GetType("Mono.Runtime") IsNot Nothing Then e.Graphics.Transform = New Drawing2D.Matrix(0.72F, 0, 0, 0.72F, 0, 0)
             Dim y As Single = e.MarginBounds.Top
             Dim format As New StringFormat
             ' les tabulations tous les 8 caractères, comme à l'écran
