@@ -466,9 +466,9 @@ Public Class BaseDB
                     ' The image name is queued in sup.bib so that supimages can delete the cover
                     ' file later.
                     texte.ecrire("sup.bib", row(9))
-                    ' The history file is deleted before the row. If Kill throws, the catch ends
-                    ' the method and the book row stays.
-                    Kill("livres\" & row(9) & ".txt")
+                    ' The history file is deleted before the row; one already gone (a second book
+                    ' with the same cover name) does not keep the row.
+                    If File.Exists(Path.Combine("livres", row(9) & ".txt")) Then Kill("livres\" & row(9) & ".txt")
                     row.Delete()
                     ' Update accepts the deletion and takes the row out of Rows, which changes the
                     ' collection under the For Each; the Exit Sub just after is what keeps the
@@ -485,7 +485,7 @@ Public Class BaseDB
         Dim row As DataRow
         Try
             For Each row In Me.DataSetLivres1.Tables("Livres").Rows
-                Kill("livres\" & row(9) & ".txt")
+                If File.Exists(Path.Combine("livres", row(9) & ".txt")) Then Kill("livres\" & row(9) & ".txt")
                 texte.ecrire("sup.bib", row(9))
                 ' Delete only marks rows that are already saved, so Rows keeps them until Update
                 ' and the loop can go on.
@@ -523,8 +523,8 @@ Public Class BaseDB
     End Function
 
     Public Sub supimages()
+        Dim numfich As Integer
         Try
-            Dim numfich As Integer
             numfich = FreeFile()
             Dim chaine As String
             FileOpen(numfich, "sup.bib", OpenMode.Input)
@@ -567,6 +567,8 @@ Public Class BaseDB
             Kill("supclasses.bib")
             texte.creer("supclasses.bib")
         Catch
+            ' A picture that cannot be deleted stops the lists here; the one being read is closed.
+            FileClose(numfich)
         End Try
     End Sub
 

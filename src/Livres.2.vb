@@ -173,7 +173,7 @@ Partial Public Class Livres
             ' Nothing here means 0. If the control's Minimum is above 0 this throws, and the
             ' fields after it are not reset.
             NumericUpDown5.Value = Nothing
-            iNbfois1 = iNbfois2 = iNbfois2 = 0
+            iNbfois1 = 0 : iNbfois2 = 0 : iNbfois3 = 0
             LivresEmpruntes1 = New livres.UtilLivre()
             LivresEmpruntes2 = New livres.UtilLivre()
             LivresEmpruntes3 = New livres.UtilLivre()
@@ -213,6 +213,8 @@ Partial Public Class Livres
             index = 0
 
         Catch
+            ' Without its cover the book is not saved: the caller tells the user.
+            Throw
         End Try
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -251,6 +253,7 @@ Partial Public Class Livres
             Else : MessageBox.Show("Le numéro du livre est déjà utilisé", "Attention", MessageBoxButtons.OK)
             End If
         Catch
+            MessageBox.Show("le livre n'a pas été ajouté", "attention", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -354,9 +357,9 @@ Partial Public Class Livres
                     TextBox23.Text = row(7).ToString()
                     ' DataTable lookup by name ignores case here, so "utilisateurs" finds the
                     ' table filled as "Utilisateurs".
+                    ' If no user matches the borrower column, TextBox24 stays empty.
+                    TextBox24.Text = Nothing
                     For Each row2 As DataRow In dataUtil.Tables("utilisateurs").Rows
-                        ' If no user matches the borrower column, TextBox24 keeps whatever the
-                        ' previously shown book left in it.
                         If row2(5) = row(8) Then
                             TextBox24.Text = row2(2) & " " & row2(1)
 
@@ -595,6 +598,8 @@ Partial Public Class Livres
             End If
             index = 0
         Catch
+            ' The book keeps its cover: the caller tells the user that it was not modified.
+            Throw
         End Try
     End Sub
 

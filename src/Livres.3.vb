@@ -88,6 +88,7 @@ Partial Public Class Livres
                 MessageBox.Show("veuillez choisir un livre par son numéro !", "attention", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         Catch
+            MessageBox.Show("le livre n'a pas été modifié", "attention", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -198,6 +199,7 @@ Partial Public Class Livres
             Accesbase.effacerToutUtil()
             MessageBox.Show("toute la base a été supprimée !, vous devez tout reparametrer !", "Avertissement", MessageBoxButtons.OK)
         Catch
+            MessageBox.Show("l'effacement a échoué", "attention", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -211,6 +213,7 @@ Partial Public Class Livres
 
 
     Public Sub trier()
+        Dim ifichier As Integer
         Try
 
             Dim j As Integer
@@ -221,7 +224,6 @@ Partial Public Class Livres
             listemetier = New ArrayList
             Dim struct As UtilLivre
             Dim afaire As ArrayList
-            Dim ifichier As Integer
             Dim iLiv As Integer
             Dim icomp As Integer
             struct.nom = Nothing
@@ -347,6 +349,8 @@ Partial Public Class Livres
             Next
             FileClose(ifichier)
         Catch
+            ' A list stopped midway still closes imprime.temp, which the next print opens again.
+            FileClose(ifichier)
         End Try
 
     End Sub
@@ -403,7 +407,7 @@ Partial Public Class Livres
 
 
     Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
-        Label48.Text = Label49.Text <> Label50.Text
+        Label48.Text = Nothing : Label49.Text = Nothing : Label50.Text = Nothing
 
         LivresEmpruntes1 = New UtilLivre
         LivresEmpruntes2 = New UtilLivre

@@ -305,7 +305,7 @@ Partial Public Class identification
         'Label7
         '
         Me.Label7.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label7.Location = New System.Drawing.Point(20, 187)
+        Me.Label7.Location = New System.Drawing.Point(16, 116)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(344, 32)
         Me.Label7.TabIndex = 2

@@ -6,6 +6,7 @@ Imports System.IO
 Public Class sauvegarde
     Dim sFichier As String
     Dim tabFormat As New ArrayList
+    Dim echec As Boolean ' vrai quand une copie de la sauvegarde a échoué
 
     Public Sub New()
         MyBase.New()
@@ -39,6 +40,7 @@ Public Class sauvegarde
             nom = Me.TextBox1.Text & "\"
             ' Nothing is copied and the form stays open unless the typed or chosen folder exists.
             If Directory.Exists(nom) = True Then
+                echec = False
                 ' Each copy runs on its own, so a missing source file does not stop the rest.
                 copier("biblio01.mdb", nom & "biblio01.mdb")
                 copier("biblio01_sav.mdb", nom & "biblio01_sav.mdb")
@@ -52,9 +54,8 @@ Public Class sauvegarde
                 copierDossier("couvertures", nom & "couvertures")
                 copierDossier("livres", nom & "livres")
                 copierDossier("utilisateurs", nom & "utilisateurs")
-                ' copier and copierDossier report no failure, so this message appears whenever the
-                ' folder exists.
-                MessageBox.Show("Sauvegarde effectuée", "Attention", MessageBoxButtons.OK)
+                ' copier and copierDossier set echec when a copy fails, and the message says so.
+                MessageBox.Show(If(echec, "La sauvegarde est incomplète", "Sauvegarde effectuée"), "Attention", MessageBoxButtons.OK)
                 Me.TextBox1.Text = Nothing
                 Me.Close()
             End If
@@ -64,14 +65,12 @@ Public Class sauvegarde
 
     Private Function copier(ByVal nom1 As String, ByVal nom2 As String)
         Try
-            ' File.Copy without the overwrite flag throws when the target exists, so the old copy
-            ' is deleted first.
-            If IO.File.Exists(nom2) = True Then
-                IO.File.Delete(nom2)
-            Else
-            End If
-            IO.File.Copy(nom1, nom2)
+            ' With the overwrite flag, the old copy is replaced only once the source is read, so a
+            ' failed copy keeps it.
+            IO.File.Copy(nom1, nom2, True)
         Catch
+            ' A source file that does not exist (biblio01_sav.mdb before any erase) is no failure.
+            If IO.File.Exists(nom1) Then echec = True
         End Try
     End Function
 
@@ -82,6 +81,7 @@ Public Class sauvegarde
             ' The True argument makes CopyFolder overwrite files already in the target folder.
             fso.CopyFolder(nom1, nom2, True)
         Catch
+            echec = True
         End Try
     End Function
 

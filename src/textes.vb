@@ -159,6 +159,8 @@ Public Class textes
             Loop
             ' Ferme le fichier
             FileClose(nFich)
+            ' creer and ecrire swallow their errors, so nom is deleted only once its copy exists.
+            If Not IO.File.Exists("copie.txt") Then Exit Sub
             ' The source is closed before Kill, since an open file cannot be deleted.
             Kill(nom)
             Rename("copie.txt", nom)
@@ -201,8 +203,8 @@ Public Class textes
             If IO.File.Exists(nom) = True Then
                 ' Ouvre le fichier en lecture 
                 FileOpen(nFich, nom, OpenMode.Input, OpenAccess.Default, OpenShare.Default)
-                ' Lit la première ligne du fichier
-                sr = LineInput(nFich)
+                ' Lit la première ligne du fichier, s'il en a une
+                If Not EOF(nFich) Then sr = LineInput(nFich)
                 ' Ferme le fichier
                 FileClose(nFich)
                 lire1 = sr

@@ -27,6 +27,8 @@ Public Class ImpressionSauvegardeTests
                 File.WriteAllText(Path.Combine(dossier, "sous", "a.txt"), "a")
             Next
             File.WriteAllText(Path.Combine(cible, "sup.bib"), "ancien")
+            ' Une copie plus ancienne dont la source manque reste là.
+            File.WriteAllText(Path.Combine(cible, "biblio01_sav.mdb"), "ancien")
             Dim f As New sauvegarde
             f.Show()
             f.TextBox1.Text = cible
@@ -40,6 +42,22 @@ Public Class ImpressionSauvegardeTests
                 Assert.Equal(dossier, File.ReadAllText(Path.Combine(cible, dossier, dossier & ".txt")))
                 Assert.Equal("a", File.ReadAllText(Path.Combine(cible, dossier, "sous", "a.txt")))
             Next
+            Assert.Equal("ancien", File.ReadAllText(Path.Combine(cible, "biblio01_sav.mdb")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SauvegardeIncompleteSignalee()
+        Using d As New DossierTest()
+            Dim cible As String = Path.Combine(d.Chemin, "cible")
+            Directory.CreateDirectory(cible)
+            Directory.Delete("livres", True)
+            Dim f As New sauvegarde
+            f.Show()
+            f.TextBox1.Text = cible
+            Cliquer(f.Button1)
+            Assert.Equal({"La sauvegarde est incomplète"}, d.Messages)
+            Assert.True(File.Exists(Path.Combine(cible, "biblio01.mdb")))
         End Using
     End Sub
 

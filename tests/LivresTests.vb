@@ -87,6 +87,13 @@ Public Class LivresTests
             f.NumericUpDown5.Value = 8
             Cliquer(f.Button1)
             Assert.Equal("remplissez tous les champs", d.Messages.Last())
+            ' Un nom de couverture tapé sans image choisie: le livre n'est pas ajouté, et on le dit.
+            f.TextBox2.Text = "Hergé"
+            FixerChamp(f, "sFichier", Nothing)
+            f.TextBox8.Text = "tapee.png"
+            d.Repondre(DialogResult.Yes)
+            Cliquer(f.Button1)
+            Assert.Equal("le livre n'a pas été ajouté", d.Messages.Last())
             Assert.Equal(1L, Lire("SELECT COUNT(*) FROM Livres"))
         End Using
     End Sub
@@ -106,6 +113,15 @@ Public Class LivresTests
             Assert.Equal(0L, Lire("SELECT COUNT(*) FROM Livres"))
             Assert.False(File.Exists(Path.Combine("livres", "0couv.png.txt")))
             Assert.Equal({"0couv.png"}, File.ReadAllLines("sup.bib"))
+            ' Deux livres de même couverture: le second se supprime sans son fichier d'historique.
+            Ajouter(d, f, 7, "Tintin", "couv.png")
+            Champ(f, "Accesbase").ajouterLivre("milou", "herge", "a", "b", "c", "1couv.png", "bleu", "roman", New TextBox, 8)
+            For Each numero As Integer In {7, 8}
+                f.NumericUpDown1.Value = numero
+                d.Repondre(DialogResult.Yes)
+                Cliquer(f.Button6)
+            Next
+            Assert.Equal(0L, Lire("SELECT COUNT(*) FROM Livres"))
         End Using
     End Sub
 
@@ -122,6 +138,11 @@ Public Class LivresTests
             Assert.Equal("absent", f.TextBox26.Text)
             Assert.Equal(Now.ToString("dd/MM/yyyy"), f.TextBox29.Text)
             Assert.Equal("", f.TextBox30.Text)
+            ' Un livre jamais emprunté, montré après: pas d'emprunteur.
+            Ajouter(d, f, 8, "Milou", "milou.png")
+            f.NumericUpDown2.Value = 8
+            Assert.Equal("milou", f.TextBox17.Text)
+            Assert.Equal("", f.TextBox24.Text)
         End Using
     End Sub
 
@@ -146,6 +167,12 @@ Public Class LivresTests
             Assert.Contains("montagne", File.ReadAllLines("listeMots.bib"))
             f.NumericUpDown3.Value = 7
             Assert.NotNull(f.PictureBox4.Image)
+            ' Un nom tapé sans image choisie: le livre garde sa couverture, et on le dit.
+            FixerChamp(f, "sFichier", Nothing)
+            f.TextBox32.Text = "tapee.png"
+            Cliquer(f.Button16)
+            Assert.Equal("le livre n'a pas été modifié", d.Messages.Last())
+            Assert.Equal("0neuve.png", Lire("SELECT [10 Image] FROM Livres"))
         End Using
     End Sub
 
@@ -213,6 +240,8 @@ Public Class LivresTests
             Dim f As Livres = Ouvrir()
             Ajouter(d, f, 7, "Tintin", "couv.png")
             Emprunter(f, 7)
+            ' Un second livre de même couverture, dont l'historique est déjà effacé avec le premier.
+            Champ(f, "Accesbase").ajouterLivre("milou", "herge", "a", "b", "c", "0couv.png", "bleu", "roman", New TextBox, 8)
             d.Repondre(DialogResult.OK, DialogResult.Cancel)
             Cliquer(f.Button21)
             Assert.Equal("l'effacement a été annulé", d.Messages.Last())
@@ -221,7 +250,7 @@ Public Class LivresTests
             Assert.Equal(736, f.Height)
             d.Repondre(DialogResult.OK, DialogResult.OK)
             Cliquer(f.Button21)
-            Assert.Equal(1L, Lire("SELECT COUNT(*) FROM Livres", "biblio01_sav.mdb"))
+            Assert.Equal(2L, Lire("SELECT COUNT(*) FROM Livres", "biblio01_sav.mdb"))
             Assert.Equal(0L, Lire("SELECT COUNT(*) FROM Livres"))
             Assert.Equal(0L, Lire("SELECT COUNT(*) FROM Utilisateurs"))
         End Using
