@@ -66,11 +66,12 @@ Partial Public Class Livres
                     ' exnom is compared with the edited text to detect a rename. Only then is the
                     ' old name logged to sup.bib and the cover handled.
                     If Not (TextBox32.Text = exnom) Then
-                        accestexte.ecrire("sup.bib", exnom)
                         ' The displayed cover is dropped before remplaceImage works on the cover
                         ' for the old name.
                         PictureBox4.Image = Nothing
                         remplaceImage(sFichier, index, TextBox32, exnom)
+                        ' Queued once the new cover is in place, so a failed edit keeps the old one.
+                        accestexte.ecrire("sup.bib", exnom)
                     End If
                     modificationLigne(NumericUpDown3.Value)
 

@@ -173,6 +173,7 @@ Public Class LivresTests
             Cliquer(f.Button16)
             Assert.Equal("le livre n'a pas été modifié", d.Messages.Last())
             Assert.Equal("0neuve.png", Lire("SELECT [10 Image] FROM Livres"))
+            Assert.Equal({"0couv.png"}, File.ReadAllLines("sup.bib"))
         End Using
     End Sub
 
