@@ -26,7 +26,7 @@ Public Class BaseDB
 
     ' gestion de la table LIVRES
 
-    Private Sub essaiDB_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub BaseDB_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Any failure here is swallowed and leaves the tables empty, so every lookup after it
             ' finds no row.

@@ -8,7 +8,7 @@ Partial Public Class Livres
         InitializeComponent()
     End Sub
 
-    Private Sub TabPage1_load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Livres_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Holds the name of the step reached. On any exception only that label is shown, so
         ' the message tells which group of steps failed.
         Dim lieu As String = "debut"
@@ -29,7 +29,7 @@ Partial Public Class Livres
 
 
             initialiser()
-            initilisationPage2()
+            initialisationPage2()
             initialisationPage3()
             initialisationPage4()
 
@@ -69,7 +69,7 @@ Partial Public Class Livres
 
 
 
-    Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
 
         Try
 
@@ -277,7 +277,7 @@ Partial Public Class Livres
             If MessageBox.Show("êtes-vous certain de supprimer ce livre?", "attention", MessageBoxButtons.YesNo) = DialogResult.No Then Exit Sub
             ' The removal reaches the database only through the Update below.
             accesbase.supprimeLivre(NumericUpDown1.Value)
-            initilisationPage2()
+            initialisationPage2()
             adapterlivre.Update(dataLivre, "Livres")
             MessageBox.Show("le livre a été définitivement supprimé", "attention")
         Catch
@@ -287,11 +287,11 @@ Partial Public Class Livres
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         Try
-            initilisationPage2()
+            initialisationPage2()
         Catch
         End Try
     End Sub
-    Private Sub initilisationPage2()
+    Private Sub initialisationPage2()
         Try
 
             PictureBox2.Image = Nothing

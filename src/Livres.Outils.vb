@@ -120,7 +120,7 @@ Partial Public Class Livres
         Me.Close()
     End Sub
 
-    Private Sub chargerTraça(ByVal num As Integer)
+    Private Sub chargerHistorique(ByVal num As Integer)
         Try
             Dim ifichier As Integer = FreeFile()
             Dim Mesrows As DataRow
@@ -141,7 +141,7 @@ Partial Public Class Livres
             ListBox1.ClearSelected()
             ' A value of 0 means no book is chosen, so nothing is loaded.
             If Not NumericUpDown4.Value = 0 Then
-                chargerTraça(NumericUpDown4.Value)
+                chargerHistorique(NumericUpDown4.Value)
             End If
         Catch
         End Try
@@ -152,7 +152,7 @@ Partial Public Class Livres
             ListBox1.Items.Clear()
             PictureBox5.Image = Nothing
             If Not NumericUpDown4.Value = 0 Then
-                chargerTraça(NumericUpDown4.Value)
+                chargerHistorique(NumericUpDown4.Value)
             End If
         Catch
         End Try
@@ -221,8 +221,8 @@ Partial Public Class Livres
             Dim Mesrows As DataRow
             Dim Mesrows2 As DataRow
             Dim Mesrows3 As DataRow
-            Dim listemetier As ArrayList
-            listemetier = New ArrayList
+            Dim listeClasses As ArrayList
+            listeClasses = New ArrayList
             Dim struct As UtilLivre
             Dim afaire As ArrayList
             Dim iLiv As Integer
@@ -240,8 +240,8 @@ Partial Public Class Livres
             ' This builds one heading per distinct class taken from column 3 of the borrowers, in
             ' first-seen order.
             For Each Mesrows In dataUtil.Tables("Utilisateurs").Rows
-                If Not listemetier.Contains(Mesrows(3)) Then
-                    listemetier.Add(Mesrows(3))
+                If Not listeClasses.Contains(Mesrows(3)) Then
+                    listeClasses.Add(Mesrows(3))
                 End If
             Next
 
@@ -329,15 +329,15 @@ Partial Public Class Livres
             FileOpen(ifichier, "imprime.temp", OpenMode.Append)
             PrintLine(ifichier, "      LISTE DES LIVRES A RENDRE PAR CLASSE      ")
             PrintLine(ifichier)
-            For iLiv = 0 To listemetier.Count - 1
+            For iLiv = 0 To listeClasses.Count - 1
                 PrintLine(ifichier)
-                PrintLine(ifichier, listemetier(iLiv).toUpper)
+                PrintLine(ifichier, listeClasses(iLiv).toUpper)
                 PrintLine(ifichier)
 
                 ' With no books due at all, every class heading is followed by "Aucun".
                 If Not j = 0 Then
                     For icomp = 0 To j - 1
-                        If afaire(icomp).classe = listemetier(iLiv) Then
+                        If afaire(icomp).classe = listeClasses(iLiv) Then
                             ' TAB(20) and TAB(50) put the title and the number in fixed columns
                             ' under the borrower name.
                             PrintLine(ifichier, afaire(icomp).nom, TAB(20), afaire(icomp).titre, TAB(50), vbTab & "Numéro:   " & afaire(icomp).num)

@@ -211,7 +211,7 @@ Partial Public Class identification
         End Try
     End Sub
     ' choix de la classe
-    Private Sub bienvenue_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub identification_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             'Les variables de base de données
             dataUtil = Accesbase.DataSetUtilisateur1
