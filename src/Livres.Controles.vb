@@ -2,24 +2,11 @@ Partial Public Class Livres
     Inherits System.Windows.Forms.Form
 
 #Region " Windows Form Designer generated code "
-    ''' <summary>
-    ''' This region belongs to the Windows Forms designer, which rewrites it whenever the form is
-    ''' edited there, so hand edits here can be lost; rename or remove controls through the
-    ''' designer.
-    ''' </summary>
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
-    ''' <summary>
-    ''' WithEvents lets Handles clauses bind to this control, and assigning a new instance to the
-    ''' field moves those handlers to it, while setting it to Nothing detaches them.
-    ''' </summary>
     Friend WithEvents TextBox9 As System.Windows.Forms.TextBox
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents TextBox10 As System.Windows.Forms.TextBox
     Friend WithEvents Label10 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' Friend makes each control reachable from any code in the same assembly, so renaming or
-    ''' deleting one can break files other than this form.
-    ''' </summary>
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents Label11 As System.Windows.Forms.Label
     Friend WithEvents Button5 As System.Windows.Forms.Button
@@ -38,18 +25,10 @@ Partial Public Class Livres
     Friend WithEvents TextBox14 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox15 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox16 As System.Windows.Forms.TextBox
-    ''' <summary>
-    ''' Value is a Decimal, and setting it outside Minimum to Maximum throws
-    ''' ArgumentOutOfRangeException, so set the range before assigning a value.
-    ''' </summary>
     Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
     Friend WithEvents Button8 As System.Windows.Forms.Button
     Friend WithEvents Button9 As System.Windows.Forms.Button
     Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
-    ''' <summary>
-    ''' Same range rule as NumericUpDown1: widen Minimum or Maximum before assigning a value outside
-    ''' the current range.
-    ''' </summary>
     Friend WithEvents NumericUpDown2 As System.Windows.Forms.NumericUpDown
     Friend WithEvents Button10 As System.Windows.Forms.Button
     Friend WithEvents Label18 As System.Windows.Forms.Label
