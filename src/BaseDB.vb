@@ -247,7 +247,6 @@ Public Class BaseDB
 
     Public Function chercherNumLivre(ByVal numero As Integer) As String
         Try
-            Dim nbr As Integer = 0
             Dim row As DataRow
             For Each row In DataSetLivres1.Tables("Livres").Rows
                 If row(0).ToString = numero Then
@@ -255,18 +254,14 @@ Public Class BaseDB
                     Exit Function
                 End If
             Next
-            ' nbr is never incremented, so this message appears whenever no row matched.
-            If nbr = 0 Then
-                MessageBox.Show("le livre n'existe pas ", "attention", MessageBoxButtons.OK)
-                Return Nothing
-            End If
+            MessageBox.Show("le livre n'existe pas ", "attention", MessageBoxButtons.OK)
+            Return Nothing
         Catch
         End Try
     End Function
 
     Public Function chercherNumLivrePresent(ByVal numero As Integer) As String
         Try
-            Dim nbr As Integer = 0
             Dim row As DataRow
             For Each row In DataSetLivres1.Tables("Livres").Rows
                 If (row(0).ToString = numero And row(10) = True) Then
@@ -274,17 +269,14 @@ Public Class BaseDB
                     Exit Function
                 End If
             Next
-            If nbr = 0 Then
-                MessageBox.Show("le livre n'est pas présent ", "attention", MessageBoxButtons.OK)
-                Return Nothing
-            End If
+            MessageBox.Show("le livre n'est pas présent ", "attention", MessageBoxButtons.OK)
+            Return Nothing
         Catch
         End Try
     End Function
 
     Public Function chercheLivreAbsent(ByVal numero As Integer) As String
         Try
-            Dim nbr As Integer = 0
             Dim row As DataRow
             For Each row In DataSetLivres1.Tables("Livres").Rows
                 If (row(0).ToString = numero And row(10) = False) Then
@@ -292,10 +284,8 @@ Public Class BaseDB
                     Exit Function
                 End If
             Next
-            If nbr = 0 Then
-                MessageBox.Show("le livre est déja présent ou n'existe pas! ", "attention", MessageBoxButtons.OK)
-                Return Nothing
-            End If
+            MessageBox.Show("le livre est déja présent ou n'existe pas! ", "attention", MessageBoxButtons.OK)
+            Return Nothing
         Catch
         End Try
     End Function
@@ -675,7 +665,6 @@ Public Class BaseDB
 
     Public Sub SupClasse(ByVal nom As String)
         Try
-            Dim num As Integer = 0
             Dim row As DataRow
             For Each row In Me.DatasetClasses1.Tables("classes").Rows
                 If row(1) = nom Then

@@ -46,7 +46,6 @@ Partial Public Class Livres
             tabFormat.Add(".jpeg")
             tabFormat.Add("jpg")
             tabFormat.Add("jpeg")
-            lieu = "formatsSSS"
 
             lieu = "listes"
             ChargementListeMot(ComboBox1)
@@ -195,9 +194,7 @@ Partial Public Class Livres
     Private Sub copierImagetext(ByVal sFichier As String, ByVal index As Integer, ByVal boite1 As TextBox, ByVal boite2 As TextBox)
         Try
 
-            Dim tablo() As String
             Dim nouveauFich As String
-            tablo = Directory.GetDirectories("couvertures")
             nouveauFich = Path.Combine("couvertures", index.ToString + boite1.Text)
             Dim fichier As New FileInfo(sFichier)
             ' When boite1 holds a.jpg and index is 0, the copy goes to couvertures\0a.jpg.
@@ -210,7 +207,6 @@ Partial Public Class Livres
             Else : copierImagetext(sFichier, index + 1, boite1, boite2)
 
             End If
-            index = 0
 
         Catch
             ' Without its cover the book is not saved: the caller tells the user.
@@ -581,9 +577,7 @@ Partial Public Class Livres
     Private Sub remplaceImage(ByVal sFichier As String, ByVal index As Integer, ByVal boite1 As TextBox, ByVal exnom As String)
         Try
 
-            Dim tablo() As String
             Dim nouveauFich As String
-            tablo = Directory.GetDirectories("couvertures")
             nouveauFich = Path.Combine("couvertures", index.ToString + boite1.Text)
             Dim fichier As New FileInfo(sFichier)
             If Not File.Exists(nouveauFich) Then
@@ -593,10 +587,8 @@ Partial Public Class Livres
                 ' stays on disk and boite1 keeps its old text.
                 Rename("livres\" + exnom + ".txt", "livres\" + index.ToString + boite1.Text + ".txt")
                 boite1.Text = index.ToString + fichier.Name
-                index = index + 1
             Else : remplaceImage(sFichier, index + 1, boite1, exnom)
             End If
-            index = 0
         Catch
             ' The book keeps its cover: the caller tells the user that it was not modified.
             Throw

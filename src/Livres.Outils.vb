@@ -122,7 +122,6 @@ Partial Public Class Livres
 
     Private Sub chargerHistorique(ByVal num As Integer)
         Try
-            Dim ifichier As Integer = FreeFile()
             Dim Mesrows As DataRow
             ListBox1.Items.Clear()
             For Each Mesrows In dataLivre.Tables("Livres").Rows
@@ -236,7 +235,6 @@ Partial Public Class Livres
 
             j = 0
             ifichier = FreeFile()
-            iNbfois1 = Not iNbfois2 = iNbfois3
             ' This builds one heading per distinct class taken from column 3 of the borrowers, in
             ' first-seen order.
             For Each Mesrows In dataUtil.Tables("Utilisateurs").Rows
@@ -368,9 +366,7 @@ Partial Public Class Livres
 
     Private Sub copiermotclefs()
         Try
-            Dim icptr As Integer
             Dim nomcamp As String
-            icptr = 0
             ChargementListeMot(ComboBox4)
             Kill("imprime.temp")
             accestexte.creer("imprime.temp")
@@ -378,9 +374,7 @@ Partial Public Class Livres
             accestexte.ecrire("imprime.temp", "LISTE DES MOTS-CLES")
             accestexte.ecrire("imprime.temp", "")
             For Each nomcamp In ComboBox4.Items
-                ' icptr follows the loop, so this writes the same item as nomcamp.
-                accestexte.ecrire("imprime.temp", ComboBox4.Items(icptr))
-                icptr = icptr + 1
+                accestexte.ecrire("imprime.temp", nomcamp)
             Next
         Catch
         End Try
@@ -414,7 +408,6 @@ Partial Public Class Livres
         LivresEmpruntes2 = New UtilLivre
         LivresEmpruntes3 = New UtilLivre
 
-        iNbfois1 = Not iNbfois2 = iNbfois2
         trier()
     End Sub
 

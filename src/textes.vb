@@ -69,9 +69,8 @@ Public Class textes
 
     Public Sub ChargerProg(ByVal CheminProgramme, ByVal CheminFichier)
         Try
-            ' The two values are joined as given by a single space. Style 1 shows the window with
-            ' focus.
-            Shell(CheminProgramme & " " & CheminFichier, 1)
+            ' The two values are joined as given by a single space.
+            Shell(CheminProgramme & " " & CheminFichier, AppWinStyle.NormalFocus)
         Catch
         End Try
     End Sub
