@@ -20,10 +20,8 @@ Partial Public Class identification
     ''' affichage_image.
     ''' </summary>
     Dim index As Integer ' variable pour bouger dans la collection
-    Dim fichier As File ' fichier 
     Dim text1 As String, text2 As String, text3 As String, text4 As String
     Dim text5 As String, text6 As String, text7 As String, text8 As String
-    Dim tex As textes = New textes ' tableau contenant la class
     ''' <summary>
     ''' Either "classes" or "utilisateurs". It decides whether a click opens a class or chooses a
     ''' user.
@@ -607,7 +605,6 @@ Partial Public Class identification
     Private Sub RechNomClasse(ByVal NomImage As String, ByVal text As Label)
         ' procedure pour rechercher le nom des classes par rapport au chemin de l'image
         Try
-            Dim fichier() As String = Directory.GetFiles("utilisateurs")
             Dim rowClasse As DataRow
             Dim img As FileInfo
             Dim row As DataRow
