@@ -19,7 +19,7 @@ Partial Public Class identification
     ''' Number of entries in photo loaded by the last call. It is the upper limit used by
     ''' affichage_image.
     ''' </summary>
-    Dim index As Integer ' variable pour bouger dans la collection
+    Dim nbPhotos As Integer ' nombre d'images dans la collection
     Dim text1 As String, text2 As String, text3 As String, text4 As String
     Dim text5 As String, text6 As String, text7 As String, text8 As String
     ''' <summary>
@@ -43,8 +43,8 @@ Partial Public Class identification
         Try
 
             ' Only the counter is reset, not photo, so callers must clear photo first. Otherwise
-            ' index would cover older entries left at the start of the list.
-            index = 0
+            ' nbPhotos would cover older entries left at the start of the list.
+            nbPhotos = 0
             Dim fich As FileInfo
             Dim f As String
             For Each f In Directory.GetFiles(dossier)
@@ -54,7 +54,7 @@ Partial Public Class identification
                 ' "a.JPG".
                 If tabformat.Contains(fich.Extension) Then
                     photo.Add(f) 'stocker le nom de l'image
-                    index = index + 1
+                    nbPhotos = nbPhotos + 1
                 End If
 
             Next
@@ -65,15 +65,15 @@ Partial Public Class identification
     End Sub
 
     ''' <summary>
-    ''' Shows up to eight pictures starting at position i and clears the slots past index. For
-    ''' example, with index 10 and i 5, slots 1 to 5 show pictures 5 to 9 and slots 6 to 8 are
+    ''' Shows up to eight pictures starting at position i and clears the slots past nbPhotos. For
+    ''' example, with nbPhotos 10 and i 5, slots 1 to 5 show pictures 5 to 9 and slots 6 to 8 are
     ''' emptied. The single Catch means an unreadable image stops the later slots from being
     ''' updated.
     ''' </summary>
     Private Sub affichage_image(ByVal i As Integer) ' procedure affichage des images
 
         Try
-            If i < index Then
+            If i < nbPhotos Then
                 ' Image.FromFile keeps the file open while the image is in use.
                 Me.PictureBox1.Image = Image.FromFile(photo(i))
 
@@ -91,7 +91,7 @@ Partial Public Class identification
                 Label9.Text = ""
                 PictureBox1.Cursor = Cursors.Arrow
             End If
-            If i + 1 < index Then
+            If i + 1 < nbPhotos Then
 
                 Me.PictureBox2.Image = Image.FromFile(photo(i + 1))
 
@@ -107,7 +107,7 @@ Partial Public Class identification
                 Me.Label10.Text = Nothing
                 PictureBox2.Cursor = Cursors.Arrow
             End If
-            If i + 2 < index Then
+            If i + 2 < nbPhotos Then
 
                 Me.PictureBox3.Image = Image.FromFile(photo(i + 2))
 
@@ -123,7 +123,7 @@ Partial Public Class identification
                 Me.Label11.Text = Nothing
                 PictureBox3.Cursor = Cursors.Arrow
             End If
-            If i + 3 < index Then
+            If i + 3 < nbPhotos Then
 
                 Me.PictureBox4.Image = Image.FromFile(photo(i + 3))
 
@@ -139,7 +139,7 @@ Partial Public Class identification
                 Label12.Text = ""
                 PictureBox4.Cursor = Cursors.Arrow
             End If
-            If i + 4 < index Then
+            If i + 4 < nbPhotos Then
 
                 Me.PictureBox5.Image = Image.FromFile(photo(i + 4))
 
@@ -156,7 +156,7 @@ Partial Public Class identification
                 Me.Label13.Text = Nothing
                 PictureBox5.Cursor = Cursors.Arrow
             End If
-            If i + 5 < index Then
+            If i + 5 < nbPhotos Then
 
                 Me.PictureBox6.Image = Image.FromFile(photo(i + 5))
 
@@ -173,7 +173,7 @@ Partial Public Class identification
                 Me.Label14.Text = Nothing
                 PictureBox6.Cursor = Cursors.Arrow
             End If
-            If i + 6 < index Then
+            If i + 6 < nbPhotos Then
 
                 Me.PictureBox7.Image = Image.FromFile(photo(i + 6))
 
@@ -189,7 +189,7 @@ Partial Public Class identification
                 Me.Label15.Text = Nothing
                 PictureBox7.Cursor = Cursors.Arrow
             End If
-            If i + 7 < index Then
+            If i + 7 < nbPhotos Then
 
                 Me.PictureBox8.Image = Image.FromFile(photo(i + 7))
 
@@ -231,7 +231,7 @@ Partial Public Class identification
             ' This must be set before affichage_image, since RechNomClasse reads it.
             nomDossier = "classes"
             Call affichage_image(0) ' on affiche les images contenues dans la collection
-            TextBox1.Text = index.ToString
+            TextBox1.Text = nbPhotos.ToString
             Button3.Visible = False
             ' Zero classes shows the help box and hides all eight pictures. Button3_Click does not
             ' change this visibility.
@@ -315,7 +315,7 @@ Partial Public Class identification
                     ' writes user names, not class names, under the pictures.
                     nomDossier = "utilisateurs"
                     Call affichage_image(0)
-                    TextBox1.Text = index.ToString
+                    TextBox1.Text = nbPhotos.ToString
                     Button3.Visible = True
                     Me.Label4.Text = "choisis ton image !"
                 End If
@@ -344,7 +344,7 @@ Partial Public Class identification
                     Call chargerUtil(text2) ' on charge l'url de l'image sur laquelle on a cliquée
                     nomDossier = "utilisateurs"
                     Call affichage_image(0)
-                    TextBox1.Text = index.ToString
+                    TextBox1.Text = nbPhotos.ToString
                     Button3.Visible = True
                     Me.Label4.Text = "choisis ton image !"
                 End If
@@ -369,7 +369,7 @@ Partial Public Class identification
                     Call chargerUtil(text3) ' on charge l'url de l'image sur laquelle on a cliquée
                     nomDossier = "utilisateurs"
                     Call affichage_image(0)
-                    TextBox1.Text = index.ToString
+                    TextBox1.Text = nbPhotos.ToString
                     Button3.Visible = True
                     Me.Label4.Text = "choisis ton image !"
                 End If
@@ -394,7 +394,7 @@ Partial Public Class identification
                     Call chargerUtil(text4) ' on charge l'url de l'image sur laquelle on a cliquée
                     nomDossier = "utilisateurs"
                     Call affichage_image(0)
-                    TextBox1.Text = index.ToString
+                    TextBox1.Text = nbPhotos.ToString
                     Button3.Visible = True
                     Me.Label4.Text = "choisis ton image !"
                 End If
@@ -419,7 +419,7 @@ Partial Public Class identification
                     Call chargerUtil(text5) ' on charge l'url de l'image sur laquelle on a cliquée
                     nomDossier = "utilisateurs"
                     Call affichage_image(0)
-                    TextBox1.Text = index.ToString
+                    TextBox1.Text = nbPhotos.ToString
                     Button3.Visible = True
                     Me.Label4.Text = "choisis ton image !"
                 End If
@@ -444,7 +444,7 @@ Partial Public Class identification
                     Call chargerUtil(text6) ' on charge l'url de l'image sur laquelle on a cliquée
                     nomDossier = "utilisateurs"
                     Call affichage_image(0)
-                    TextBox1.Text = index.ToString
+                    TextBox1.Text = nbPhotos.ToString
                     Button3.Visible = True
                     Me.Label4.Text = "choisis ton image !"
                 End If
@@ -469,7 +469,7 @@ Partial Public Class identification
                     Call chargerUtil(text7) ' on charge l'url de l'image sur laquelle on a cliquée
                     nomDossier = "utilisateurs"
                     Call affichage_image(0)
-                    TextBox1.Text = index.ToString
+                    TextBox1.Text = nbPhotos.ToString
                     Button3.Visible = True
                     Me.Label4.Text = "choisis ton image !"
                 End If
@@ -494,7 +494,7 @@ Partial Public Class identification
                     Call chargerUtil(text8) ' on charge l'url de l'image sur laquelle on a cliquée
                     nomDossier = "utilisateurs"
                     Call affichage_image(0)
-                    TextBox1.Text = index.ToString
+                    TextBox1.Text = nbPhotos.ToString
                     Button3.Visible = True
                     Me.Label4.Text = "choisis ton image !"
                 End If
@@ -539,8 +539,8 @@ Partial Public Class identification
             Dim row As DataRow
             Dim rowClasse As DataRow
             Dim nomclasse As String
-            ' Here photo and index are both reset, so the list holds only this class's users.
-            index = 0
+            ' Here photo and nbPhotos are both reset, so the list holds only this class's users.
+            nbPhotos = 0
             img = New FileInfo(NomImage) ' je créé un objet fileinfo pour aller chercher le nom
             photo.Clear()
             ' Tables("classes") finds the table filled as "Classes" because DataSet table lookup
@@ -562,7 +562,7 @@ Partial Public Class identification
                     ' file listed by two matching rows is added twice.
                     If (row(3) = nomclasse) And ("utilisateurs" & Path.DirectorySeparatorChar & row(5) = dossier) Then
                         photo.Add(dossier)
-                        index = index + 1
+                        nbPhotos = nbPhotos + 1
                     End If
                 Next
             Next
@@ -583,7 +583,7 @@ Partial Public Class identification
             Call charger_photo("classes") '  on charge les images
             nomDossier = "classes"
             Call affichage_image(0) ' on affiche les images contenues dans la collection
-            TextBox1.Text = index.ToString
+            TextBox1.Text = nbPhotos.ToString
             Button3.Visible = False
         Catch
 

@@ -141,7 +141,7 @@ Public Class textes
     ''' Removes every line equal to ligne, not just the first. It rewrites the other lines into
     ''' copie.txt in the current folder, then replaces nom with it.
     ''' </summary>
-    Public Sub supprimmeLigne(ByVal nom As String, ByVal ligne As String)
+    Public Sub supprimeLigne(ByVal nom As String, ByVal ligne As String)
         Try
             Dim sr As String
             Dim nFich As Integer = FreeFile()
